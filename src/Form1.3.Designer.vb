@@ -34,7 +34,7 @@ Partial Class Form1
     Friend WithEvents Label36 As Label
     Friend WithEvents ping_Printer_Ctrl_Factu_Sytalio As Button
     Friend WithEvents Label37 As Label
-    Friend WithEvents Ping_Printer_Zalreno As Button
+    Friend WithEvents Ping_Printer_Sonae As Button
     Friend WithEvents Label38 As Label
     Friend WithEvents Ping_printer_DAF_Sytalio As Button
     Friend WithEvents Label39 As Label

@@ -5,9 +5,21 @@ Partial Public Class Form1
 
     'Exigido pelo Windows Form Designer
 
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BackgroundWorker1.RunWorkerAsync(5)
+        MeuIP.Text = Array.Find(Net.Dns.GetHostAddresses(Net.Dns.GetHostName()), Function(ip) ip.AddressFamily = Net.Sockets.AddressFamily.InterNetwork).ToString()
+        datahora.Text = DateTime.Now.ToString()
+    End Sub
+
+    Private Sub BtnShell_Click(sender As Object, e As EventArgs)
+        If psi Is Nothing Then psi = New System.Diagnostics.ProcessStartInfo("cmd.exe")
+        If cmd IsNot Nothing Then cmd.Dispose()
+        cmd = System.Diagnostics.Process.Start(psi)
+    End Sub
+
     Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button_Pinga_Richo_Aguda.Click
         ' This call waits for the reply or timeout, so the form stops responding until then.
-        If My.Computer.Network.Ping("172.20.1.36") = True Then
+        If My.Computer.Network.Ping(Endereco("172.20.1.36")) = True Then
             MessageBox.Show("Ping com Sucesso Ip=172.20.1.36", "Comando Ping", MessageBoxButtons.OK)
         Else
             MessageBox.Show("Ping Falhou", "Comando Ping", MessageBoxButtons.RetryCancel)
