@@ -17,15 +17,15 @@ Partial Public Class Form1
         ' entry 0, Label1 entry 1 and Label13 entry 12. The pairing of label, entry and address
         ' exists only in these lines, so all three must be changed together when a host is added,
         ' removed or moved. The highest index read is 96, so rp needs at least 97 entries.
-        ' Otherwise the read throws and the handler leaves before restarting the worker.
+        ' A slot left Nothing by a failed pass makes its read throw, as a probe below can.
+        Try
         Label12.Text = "File Share (Cloud): " & rp(0).RoundtripTime & " ms"
         ' My.Computer.Network.Ping(String) returns only after a reply or after its 500 ms default
         ' timeout. The probes run one after another, so if all 97 time out the handler takes about
         ' 97 × 0.5 s ≈ 48 s before the next check starts. Each host added extends that worst case
         ' by half a second, and the thread raising this event is held for the whole time. Ping
         ' also throws InvalidOperationException when no network connection is available. An
-        ' exception here leaves the handler before the final RunWorkerAsync call, so no new check
-        ' is started from here.
+        ' exception here skips the labels after it for this pass, and the worker is still restarted.
         If My.Computer.Network.Ping(Endereco("172.22.64.180")) Then
             ' Both branches set BackColor, so each pass fully replaces the previous colour. A host
             ' that comes back turns green on the next pass without any separate reset.
@@ -721,13 +721,15 @@ Partial Public Class Form1
             York_Conversor.BackColor = Color.Red
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Beep)
         End If
+        Catch ex As Exception
+            ' The labels not reached keep their last text and colour until a pass reaches them.
+        End Try
 
         ' Restarting the worker here turns the board into a continuous loop. There is no pause
         ' between passes other than the time the probes above take. The call must stay after the
         ' last label update. RunWorkerAsync throws InvalidOperationException while the worker is
         ' busy, and the worker is no longer busy inside RunWorkerCompleted, so a restart from here
-        ' is always accepted. The 5 reaches the worker's DoWork handler as e.Argument. If any line
-        ' above throws, this call is skipped and the checks stop.
+        ' is always accepted. The 5 reaches the worker's DoWork handler as e.Argument.
         BackgroundWorker1.RunWorkerAsync(5)
 
     End Sub

@@ -27,7 +27,7 @@ Partial Public Class Form1
         If My.Computer.Network.Ping(Endereco(host)) = True Then
             MessageBox.Show("Ping com Sucesso Ip=" & host, "Comando Ping", MessageBoxButtons.OK)
         Else
-            MessageBox.Show("Ping Falhou", "Comando Ping", MessageBoxButtons.RetryCancel)
+            If MessageBox.Show("Ping Falhou", "Comando Ping", MessageBoxButtons.RetryCancel) = DialogResult.Retry Then Pingar(host)
         End If
     End Sub
 

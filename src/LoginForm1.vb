@@ -3,7 +3,8 @@ Public Class LoginForm1
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
 
         ' On a mismatch nothing happens, and the dialog stays open for another try.
-        If (UsernameTextBox.Text = "admin" And PasswordTextBox.Text = "admin") Then
+        ' The account is the Utilizador and Senha settings in App.config.
+        If (String.Equals(UsernameTextBox.Text, System.Configuration.ConfigurationManager.AppSettings("Utilizador")) And String.Equals(PasswordTextBox.Text, System.Configuration.ConfigurationManager.AppSettings("Senha"))) Then
             ' This dialog is not closed or hidden here.
             Form1.Show()
         End If

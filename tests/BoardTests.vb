@@ -6,17 +6,18 @@ Imports System.Text.RegularExpressions
 Public Class BoardTests
 
     <Fact>
-    Sub LoginOpensTheBoardOnlyOnAdmin()
+    Sub LoginOpensTheBoardOnlyOnTheAccountInTheSettings()
         Dim login As New LoginForm1()
         login.Show()
         login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "wrong"
+        ' The tests' App.config sets the password to teste.
+        login.PasswordTextBox.Text = "admin"
         Click(login.OK)
         Dim board = ping_valtevia.My.MyProject.Forms.m_Form1
         Assert.True(board Is Nothing OrElse board.IsDisposed OrElse Not board.Visible)
         Assert.True(login.Visible)
 
-        login.PasswordTextBox.Text = "admin"
+        login.PasswordTextBox.Text = "teste"
         Click(login.OK)
         board = ping_valtevia.My.MyProject.Forms.m_Form1
         Assert.True(board.Visible)
@@ -74,6 +75,15 @@ Public Class BoardTests
         Assert.Equal("AP-2 FEF:67 ms", board.AP2fef.Text)
         Assert.Equal("AP-4 FEF:69 ms", board.Label85.Text)
         Assert.Equal("Conversor York:96 ms", board.York_Conversor.Text)
+    End Sub
+
+    <Fact>
+    Sub APassThatFailsStillStartsTheNext()
+        Dim board As New Form1()
+        ' No pass has filled rp yet, so the first read throws.
+        GetType(Form1).GetMethod("BackgroundWorker1_RunWorkerCompleted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(board, {Nothing, Nothing})
+        Assert.True(board.BackgroundWorker1.IsBusy)
+        CloseBoard(board)
     End Sub
 
     <Fact>
