@@ -3,8 +3,6 @@ Imports System.Net.NetworkInformation
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Exigido pelo Windows Form Designer
-
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BackgroundWorker1.RunWorkerAsync(5)
         MeuIP.Text = Array.Find(Net.Dns.GetHostAddresses(Net.Dns.GetHostName()), Function(ip) ip.AddressFamily = Net.Sockets.AddressFamily.InterNetwork).ToString()
@@ -17,7 +15,7 @@ Partial Public Class Form1
         cmd = System.Diagnostics.Process.Start(psi)
     End Sub
 
-    Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button_Pinga_Richo_Aguda.Click
+    Private Sub Button_Pinga_Richo_Aguda_Click(sender As Object, e As EventArgs) Handles Button_Pinga_Richo_Aguda.Click
         Pingar("172.20.1.36")
     End Sub
 

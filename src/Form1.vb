@@ -15,6 +15,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim cmd As System.Diagnostics.Process
 
+    'Exigido pelo Windows Form Designer
     ''' <summary>
     ''' This holds the form's non-visual components, unlike the controls in Controls.
     ''' </summary>
